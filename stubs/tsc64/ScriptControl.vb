@@ -2,10 +2,6 @@
 ' only the members that the VBX evaluator calls. The added code and the expression are compiled in
 ' memory as Visual Basic by Roslyn, Option Strict off with Microsoft.VisualBasic imported, so Trim,
 ' Left, Mid and IsNumeric resolve as in VBScript.
-Imports System.IO
-Imports System.Reflection
-Imports Microsoft.CodeAnalysis
-Imports Microsoft.CodeAnalysis.VisualBasic
 
 <System.Runtime.InteropServices.ProgId("ScriptControl")>
 Public Class ScriptControl
