@@ -1,4 +1,3 @@
-' One class, so that the tests that share the form's engines run one after another.
 Public Class F_MainTests
     Private Shared Function ShownForm() As F_Main
         Dim dForm As New F_Main()

@@ -1,3 +1,7 @@
+' Tests run one after another: starting the program while a test's form opens its connection to the
+' display makes that connection fail at times.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class StartTest
     <Fact>
     Public Sub ProgramComesUpAndStaysRunning()
