@@ -15,10 +15,11 @@ Public Class F_Main
             TXT_Err.Text = ex.Message
         End Try
         Try
-            Dim mJsEngine = New JScriptEngine()
-            ' Reads the text box again because pFormula now holds the kernel result; a new engine
-            ' per click keeps no script state between runs.
-            TXT_ResultB.Text = mJsEngine.Evaluate(TXT_Formula.Text)
+            Using mJsEngine = New JScriptEngine()
+                ' Reads the text box again because pFormula now holds the kernel result; a new engine
+                ' per click keeps no script state between runs.
+                TXT_ResultB.Text = mJsEngine.Evaluate(TXT_Formula.Text)
+            End Using
         Catch ex As Exception
             TXT_ResultB.Text = "<eval-err>"
             ' Shares TXT_Err with the kernel, so a JScript error replaces the kernel message.
@@ -105,7 +106,7 @@ Public Class F_Main
                     ' /s suppresses RegSvr32's own dialogs, and the quotes keep a path with spaces
                     ' as one argument.
                     pInfo.Arguments = "/s """ & pFullFilename & """"
-                    System.Diagnostics.Process.Start(pInfo)
+                    System.Diagnostics.Process.Start(pInfo).WaitForExit()
                 Catch eex As Exception
                     MsgBox("Fehler bei Initialisierung vom MSScriptControl: " & eex.Message)
                 End Try
@@ -113,8 +114,8 @@ Public Class F_Main
                 MsgBox("Fehler bei Initialisierung vom MSScriptControl, Datei '" & pEvalCntrl_DllName & "' nicht installiert")
             End If
 
-            ' This runs whether or not RegSvr32 was started, and Process.Start does not wait for
-            ' it to finish, so the result depends only on whether the control can be created now.
+            ' This runs whether or not RegSvr32 was started, after it has finished, so the result
+            ' depends only on whether the control can be created now.
             pEvalCntrl = CreateObject("ScriptControl")
         Catch ex As Exception
             MsgBox("Fehler bei Initialisierung vom MSScriptControl: " & ex.Message)

@@ -48,5 +48,20 @@ Public Class F_MainTests
     <Fact>
     Public Sub RegisterCtrlFindsTheScriptControl()
         Assert.True(F_Main.RegisterCtrl())
+
+        ' A RegSvr32 that takes a while must have finished before RegisterCtrl answers.
+        Dim dFolder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim dDone = Path.Combine(dFolder, "done")
+        Dim dPath = Environment.GetEnvironmentVariable("PATH")
+        File.WriteAllText(Path.Combine(dFolder, "RegSvr32"), "#!/bin/sh" & vbLf & "sleep 1; touch '" & dDone & "'" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(dFolder, "RegSvr32")).WaitForExit()
+        Try
+            Environment.SetEnvironmentVariable("PATH", dFolder & ":" & dPath)
+            Assert.True(F_Main.RegisterCtrl())
+            Assert.True(File.Exists(dDone))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", dPath)
+            Directory.Delete(dFolder, True)
+        End Try
     End Sub
 End Class
