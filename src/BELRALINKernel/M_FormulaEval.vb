@@ -36,10 +36,7 @@ Module M_FormulaEval
         If (pFEEngine Is Nothing) Then
             Try
                 If (pRetryCounter < pRetryMax) Then
-                    Dim dTmp As VsaEngine = VsaEngine.CreateEngine()
-                    If (dTmp IsNot Nothing) Then
-                        pFEEngine = dTmp
-                    End If
+                    pFEEngine = VsaEngine.CreateEngine()
                 Else
                     Initialize_FEEngine = False
                     MsgBox("Error initializing FormulaEngine")
