@@ -8,27 +8,27 @@ Module M_FormulaEval
     Private pRetryCounter As Integer = 0
 
     Public Function BELRALINFormulaEval(FormulaStr As String) As String
-        Dim stmpx As String
-        Dim d As String
-        stmpx = ""
+        Dim dResult As String
+        Dim dFormula As String
+        dResult = ""
         If (Initialize_FEEngine()) Then
             Try
-                d = FormulaStr.Trim()
-                If (d.StartsWith("=")) Then
-                    d = d.Substring(1)
+                dFormula = FormulaStr.Trim()
+                If (dFormula.StartsWith("=")) Then
+                    dFormula = dFormula.Substring(1)
                 End If
-                If (d.Length > 0) Then
-                    stmpx = Eval.JScriptEvaluate(d, Nothing, pFEEngine).ToString()
+                If (dFormula.Length > 0) Then
+                    dResult = Eval.JScriptEvaluate(dFormula, Nothing, pFEEngine).ToString()
                 End If
             Catch ex As Exception
                 ' errors are reported to user; the returned string holds the error text.
-                stmpx = "Error evaluating formula: '" & FormulaStr & "'"
+                dResult = "Error evaluating formula: '" & FormulaStr & "'"
                 MsgBox("Error evaluating formula: '" & FormulaStr & "'" & vbCrLf & ex.Message)
             End Try
         Else
 
         End If
-        Return stmpx
+        Return dResult
     End Function
 
     Private Function Initialize_FEEngine() As Boolean
