@@ -15,10 +15,10 @@ Public Class F_Main
             TXT_Err.Text = ex.Message
         End Try
         Try
-            Using mJsEngine = New JScriptEngine()
+            Using pJsEngine = New JScriptEngine()
                 ' Reads the text box again because pFormula now holds the kernel result; a new engine
                 ' per click keeps no script state between runs.
-                TXT_ResultB.Text = mJsEngine.Evaluate(TXT_Formula.Text)
+                TXT_ResultB.Text = pJsEngine.Evaluate(TXT_Formula.Text)
             End Using
         Catch ex As Exception
             TXT_ResultB.Text = "<eval-err>"
